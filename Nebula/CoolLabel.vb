@@ -1,0 +1,3 @@
+Public Class CoolLabel
+    Inherits Label
+End Class

@@ -1,0 +1,3 @@
+Public Class CoolLedCheckBox
+    Inherits CheckBox
+End Class

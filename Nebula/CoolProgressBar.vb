@@ -1,0 +1,3 @@
+Public Class CoolProgressBar
+    Inherits ProgressBar
+End Class

@@ -1,0 +1,3 @@
+Public Class CoolRadioButton
+    Inherits RadioButton
+End Class

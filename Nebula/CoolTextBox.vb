@@ -1,0 +1,3 @@
+Public Class CoolTextBox
+    Inherits TextBox
+End Class

@@ -246,6 +246,8 @@ Partial Class frmMain
         tbpTextBox.Text = "CoolTextBox"
         lblMoveForm.SetBounds(4, 334, 144, 24)
         lblMoveForm.Text = "Move Form"
+        lblMoveForm.MoveForm = True
+        lblTitlebar.MoveForm = True
         lblMoveInfo.SetBounds(156, 334, 480, 24)
         lblMoveInfo.Text = "Drag the label on the left, or the title bar, to move the window."
         lblButton1.Text = "Button 1"

@@ -1,7 +1,4 @@
-''' <summary>
-''' A label on a vertical gradient derived from its BackColor. With MoveForm set, dragging it with
-''' the left mouse button moves the form that holds it.
-''' </summary>
+''' <summary>A gradient label; with MoveForm set, a drag with the left button moves its form.</summary>
 Public Class CoolLabel
     Inherits Label
 

@@ -1,7 +1,4 @@
-''' <summary>
-''' A progress bar that paints itself: a gradient bar over the share of its width that Value
-''' holds between Minimum and Maximum, the rest empty, with a thin border.
-''' </summary>
+''' <summary>A progress bar painted as a gradient over Value's share of its width.</summary>
 Public Class CoolProgressBar
     Inherits ProgressBar
 

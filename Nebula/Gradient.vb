@@ -1,7 +1,4 @@
-''' <summary>
-''' The gradient that CoolLabel, CoolRadioButton and CoolProgressBar paint: vertical, from a
-''' lighter shade of the colour at the top to the colour itself at the bottom.
-''' </summary>
+''' <summary>Fills an area with a vertical gradient from a light shade of a colour to the colour.</summary>
 Friend Module Gradient
 
     Sub Fill(ByVal g As Graphics, ByVal area As Rectangle, ByVal color As Color)

@@ -249,7 +249,7 @@ Partial Class frmMain
         lblMoveForm.MoveForm = True
         lblTitlebar.MoveForm = True
         lblMoveInfo.SetBounds(156, 334, 480, 24)
-        lblMoveInfo.Text = "Drag the label on the left, or the title bar, to move the window."
+        lblMoveInfo.Text = "<- Drag this label to move the window."
         lblButton1.Text = "Button 1"
         lblButton2.Text = "Button 2"
         lblButton3.Text = "Button 3"
@@ -290,8 +290,7 @@ Partial Class frmMain
         Me.ClientSize = New Size(640, 362)
     End Sub
 
-    ' Adds the children to their container in a grid of the given columns, captions those with
-    ' no text by their kind and place ("CoolLabel 7") and gives the progress bars their values.
+    ' Adds children in a grid, captions them by kind and place, and gives progress bars values.
     Private Sub Place(ByVal parent As Control, ByVal columns As Integer, ByVal ParamArray children() As Control)
         parent.Controls.AddRange(children)
         For i As Integer = 0 To children.Length - 1

@@ -27,8 +27,8 @@ Public Class frmMain
         Try
             Dim img As Image
             ' One Image instance is shared by all five tab pages, and the file stays locked while
-            ' it is in use. StartupPath has no trailing backslash, so the path adds one.
-            img = Image.FromFile(Application.StartupPath + "\Background.jpg")
+            ' it is in use. Path.Combine joins StartupPath and the name with the platform's separator.
+            img = Image.FromFile(IO.Path.Combine(Application.StartupPath, "Background.jpg"))
             tbpLabel.BackgroundImage = img
             tbpLedCheckBox.BackgroundImage = img
             tbpProgressBar.BackgroundImage = img

@@ -32,6 +32,51 @@ Public Class FormTests
         Next
     End Sub
 
+    ' Job 2: the window and the title bar read the caption with a plain version.
+    <Fact> Public Sub CaptionShowsThePlainVersion()
+        Assert.Matches("^Nebula Library Demo \d+\.\d+\.\d+$", form.Text)
+        Assert.Equal(form.Text, form.lblTitlebar.Text)
+    End Sub
+
+    ' Job 3: one picture behind all five pages; without the file none, and Load does not fail.
+    <Fact> Public Sub BackgroundIsSharedOrAbsent()
+        Dim pictures = Function(f As NebulaDemo.frmMain) {f.tbpLabel, f.tbpLedCheckBox, f.tbpProgressBar, f.tbpRadioButton, f.tbpTextBox}.Select(Function(p) p.BackgroundImage).Distinct().Single()
+        Assert.NotNull(pictures(form))
+        Dim path = IO.Path.Combine(Application.StartupPath, "Background.jpg")
+        IO.File.Move(path, path & ".away")
+        Try
+            Using bare As New NebulaDemo.frmMain
+                bare.Show()
+                Assert.Null(pictures(bare))
+            End Using
+        Finally
+            IO.File.Move(path & ".away", path)
+        End Try
+    End Sub
+
+    ' Job 4: a click on lblClose closes the window.
+    <Fact> Public Sub CloseLabelClosesTheWindow()
+        Raise(form.lblClose, "OnClick", EventArgs.Empty)
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    ' Job 5: each button shows the thank-you box; a timer reads it and closes it.
+    <Fact> Public Sub ButtonsShowTheThankYouBox()
+        For Each button In {form.lblButton1, form.lblButton2, form.lblButton3}
+            Dim seen As String = Nothing
+            Using timer As New Timer With {.Interval = 100, .Enabled = True}
+                AddHandler timer.Tick, Sub()
+                    timer.Stop()
+                    Dim box = Application.OpenForms(Application.OpenForms.Count - 1)
+                    seen = box.Text & "|" & box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                    box.Close()
+                End Sub
+                Raise(button, "OnClick", EventArgs.Empty)
+            End Using
+            Assert.Equal("Nebula Library Demo|Thank you for clicking me." & vbNewLine & "You made a simple button very happy.", seen)
+        Next
+    End Sub
+
     ' Job 6: dragging moves the window only from a label with MoveForm set.
     <Fact> Public Sub DragMovesTheWindowOnlyFromMoveFormLabels()
         Dim start = form.Location

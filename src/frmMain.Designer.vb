@@ -105,17 +105,17 @@ Partial Class frmMain
     Friend WithEvents chkLed1 As Nebula.CoolLedCheckBox
     Friend WithEvents lblNgc8 As System.Windows.Forms.Label
     Friend WithEvents prgNebula07 As Nebula.CoolProgressBar
-    Friend WithEvents chkNebula08 As Nebula.CoolProgressBar
-    Friend WithEvents chkNebula09 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula08 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula09 As Nebula.CoolProgressBar
     Friend WithEvents tbpTextBox As System.Windows.Forms.TabPage
-    Friend WithEvents chkNebula10 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula10 As Nebula.CoolProgressBar
     Friend WithEvents prgNebula06 As Nebula.CoolProgressBar
-    Friend WithEvents chkNebula15 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula15 As Nebula.CoolProgressBar
     Friend WithEvents lblButton1 As Nebula.CoolLabel
-    Friend WithEvents chkNebula14 As Nebula.CoolProgressBar
-    Friend WithEvents chkNebula13 As Nebula.CoolProgressBar
-    Friend WithEvents chkNebula12 As Nebula.CoolProgressBar
-    Friend WithEvents chkNebula11 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula14 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula13 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula12 As Nebula.CoolProgressBar
+    Friend WithEvents prgNebula11 As Nebula.CoolProgressBar
     Friend WithEvents lblButton3 As Nebula.CoolLabel
     Friend WithEvents prgNebula05 As Nebula.CoolProgressBar
     Friend WithEvents prgNebula04 As Nebula.CoolProgressBar
@@ -192,21 +192,21 @@ Partial Class frmMain
         lblNebula35 = New Nebula.CoolLabel
         prgNebula07 = New Nebula.CoolProgressBar
         lblNebula36 = New Nebula.CoolLabel
-        chkNebula08 = New Nebula.CoolProgressBar
+        prgNebula08 = New Nebula.CoolProgressBar
         lblNebula37 = New Nebula.CoolLabel
-        chkNebula09 = New Nebula.CoolProgressBar
+        prgNebula09 = New Nebula.CoolProgressBar
         lblNebula38 = New Nebula.CoolLabel
-        chkNebula10 = New Nebula.CoolProgressBar
+        prgNebula10 = New Nebula.CoolProgressBar
         lblNebula39 = New Nebula.CoolLabel
-        chkNebula11 = New Nebula.CoolProgressBar
+        prgNebula11 = New Nebula.CoolProgressBar
         lblNebula40 = New Nebula.CoolLabel
-        chkNebula12 = New Nebula.CoolProgressBar
+        prgNebula12 = New Nebula.CoolProgressBar
         lblNebula41 = New Nebula.CoolLabel
-        chkNebula13 = New Nebula.CoolProgressBar
+        prgNebula13 = New Nebula.CoolProgressBar
         lblNebula42 = New Nebula.CoolLabel
-        chkNebula14 = New Nebula.CoolProgressBar
+        prgNebula14 = New Nebula.CoolProgressBar
         lblNebula43 = New Nebula.CoolLabel
-        chkNebula15 = New Nebula.CoolProgressBar
+        prgNebula15 = New Nebula.CoolProgressBar
         grpGradients1 = New GroupBox
         grpGradients2 = New GroupBox
         radNebula01 = New Nebula.CoolRadioButton
@@ -270,10 +270,10 @@ Partial Class frmMain
         Place(tbpProgressBar, 4, lblNebula29, prgNebula01, lblNebula30, prgNebula02,
             lblNebula31, prgNebula03, lblNebula32, prgNebula04, lblNebula33,
             prgNebula05, lblNebula34, prgNebula06, lblNebula35, prgNebula07,
-            lblNebula36, chkNebula08, lblNebula37, chkNebula09, lblNebula38,
-            chkNebula10, lblNebula39, chkNebula11, lblNebula40, chkNebula12,
-            lblNebula41, chkNebula13, lblNebula42, chkNebula14, lblNebula43,
-            chkNebula15)
+            lblNebula36, prgNebula08, lblNebula37, prgNebula09, lblNebula38,
+            prgNebula10, lblNebula39, prgNebula11, lblNebula40, prgNebula12,
+            lblNebula41, prgNebula13, lblNebula42, prgNebula14, lblNebula43,
+            prgNebula15)
         Place(grpGradients1, 1, radNebula01, radNebula02, radNebula03, radNebula04,
             radNebula05, radNebula06)
         Place(grpGradients2, 1, radNebula07, radNebula08, radNebula09, radNebula10,
